@@ -1,7 +1,7 @@
 Namespace ZALTETOR.jalleRoTableAdapters
     
     Partial Public Class velnenixPATableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits jalleRoTableAdapter
         
 #Region "Métodos de Insert"
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -4,7 +4,7 @@ Option Explicit On
 Namespace ZALTETOR.jalleRoTableAdapters
     
     Partial Public Class velnenixPATableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits jalleRoTableAdapter
         
         ''' <summary>
         ''' DataObjectMethodAttribute with Update and True marks this overload as the default update

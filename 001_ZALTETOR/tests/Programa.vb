@@ -1,0 +1,96 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program's own forms, each test in a DataDirectory of its own.
+''' </summary>
+Friend Module Programa
+
+    ''' <summary>
+    ''' A new, empty DataDirectory: the program creates its database there.
+    ''' </summary>
+    Function NovaPasta() As String
+        Dim pasta As String = Path.Combine(Path.GetTempPath(), "zaltetor-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(pasta)
+        AppDomain.CurrentDomain.SetData("DataDirectory", pasta)
+        Return pasta
+    End Function
+
+    ''' <summary>
+    ''' The program's default instances (My.Forms).
+    ''' </summary>
+    ReadOnly Property Janelas() As Global.My.MyProject.MyForms
+        Get
+            Return Global.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Closes every window, so the next test gets new default instances.
+    ''' </summary>
+    Sub FecharJanelas()
+        For Each janela As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            janela.Dispose()
+        Next
+    End Sub
+
+    Function Coluna(ByVal grade As DataGridView, ByVal indice As Integer) As String()
+        Return grade.Rows.Cast(Of DataGridViewRow)().Select(Function(linha) CStr(linha.Cells(indice).Value)).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Raises the grid's CellContentDoubleClick on a row, as a double-click on its content does.
+    ''' </summary>
+    Sub DuploClique(ByVal grade As DataGridView, ByVal linha As Integer)
+        grade.CurrentCell = grade.Rows(linha).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        GetType(DataGridView).GetMethod("OnCellContentDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance) _
+            .Invoke(grade, New Object() {New DataGridViewCellEventArgs(grade.CurrentCell.ColumnIndex, linha)})
+    End Sub
+End Module
+
+''' <summary>
+''' While it lives, answers in turn each modal window that the program opens: a message box with
+''' the button that the next answer names (else its first button), an InputBox or a file dialog
+''' with the next answer as its text. The text of each message box is kept in Mensagens.
+''' </summary>
+Friend NotInheritable Class Respostas
+    Implements IDisposable
+
+    Public ReadOnly Mensagens As New List(Of String)
+    Private ReadOnly fila As Queue(Of String)
+    Private WithEvents relogio As New Timer() With {.Interval = 50}
+    Private respondida As Form
+
+    Sub New(ByVal ParamArray respostas As String())
+        fila = New Queue(Of String)(respostas)
+        relogio.Start()
+    End Sub
+
+    ReadOnly Property Restantes() As Integer
+        Get
+            Return fila.Count
+        End Get
+    End Property
+
+    Private Sub Responder() Handles relogio.Tick
+        Dim janela As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+        If janela Is Nothing OrElse janela Is respondida Then Return
+        respondida = janela
+        Dim botoes As List(Of Button) = janela.Controls.OfType(Of Button)().ToList()
+        Dim texto As FieldInfo = janela.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If texto IsNot Nothing Then
+            Mensagens.Add(CStr(texto.GetValue(janela)))
+            Dim botao As Button = botoes.FirstOrDefault(Function(b) fila.Count > 0 AndAlso b.Text = fila.Peek())
+            If botao Is Nothing Then botao = botoes(0) Else fila.Dequeue()
+            botao.PerformClick()
+        Else
+            janela.Controls.Cast(Of Control)().First(Function(c) TypeOf c Is TextBox OrElse TypeOf c Is ComboBox).Text = fila.Dequeue()
+            botoes.First(Function(b) b.Text = "OK" OrElse b.Text = "Open").PerformClick()
+        End If
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        relogio.Dispose()
+    End Sub
+End Class
