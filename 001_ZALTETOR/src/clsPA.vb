@@ -109,8 +109,8 @@ Public Class clsPA
     Dim m_status As String
 
     ''' <summary>
-    ''' This is the record key. CarregaDados fills it, and the update path of Gravar uses it through
-    ''' Val to pick the row to rewrite. Inserts never write it.
+    ''' This is the record key. CarregaDados fills it, the insert path of Gravar sets it to the new
+    ''' row's key, and the update path uses it through Val to pick the row to rewrite.
     ''' </summary>
     Property codigo() As String
         Get
@@ -840,7 +840,7 @@ Public Class clsPA
         If tipoAcao = "Novo" Then
             ' The column list and the values list are matched by position. A column added, removed
             ' or moved here must change at the same place in the values below. codigo is not in
-            ' the list, so the key of the new row comes from the table, not from m_codigo. Status
+            ' the list: the table gives the new row its key, which is read back into m_codigo. Status
             ' is written exactly as set; only the update path changes it.
             sql = "insert into velnenixPA(" & _
                   " versao," & _
@@ -1097,6 +1097,7 @@ Public Class clsPA
         Try
             objConn.Open()
             objcomm.ExecuteNonQuery()
+            If tipoAcao = "Novo" Then m_codigo = New OleDbCommand("SELECT @@IDENTITY", objConn).ExecuteScalar()
             objConn.Close()
             Return True
         Catch ex As Exception

@@ -20,6 +20,8 @@ Public Class clsValidar
 	ByVal campo As String) As Boolean
 		If Not IsNumeric(Trim(valor)) Then
 			erros = campo & ": Somente números"
+		Else
+			Return True
 		End If
 	End Function
 
@@ -28,6 +30,8 @@ Public Class clsValidar
 	ByVal campo As String) As Boolean
 		If Not IsDate(Trim(valor)) Then
 			erros = campo & ": Data inválida"
+		Else
+			Return True
 		End If
 	End Function
 
@@ -38,6 +42,8 @@ Public Class clsValidar
 	ByVal tamanhoMin As Integer) As Boolean
 		If valor.Length > tamanhoMax Or valor.Length < tamanhoMin Then
 			erros = campo & ": Qtd caracter no máximo de " & tamanhoMax & " e mínimo de " & tamanhoMin
+		Else
+			Return True
 		End If
 	End Function
 
@@ -47,6 +53,8 @@ Public Class clsValidar
 		' A value starting with "." or shorter than tamanho also counts as not filled in.
 		If Trim(valor) = "" Or Left(Trim(valor), 1) = "." Or valor.Length < tamanho Then
 			erros = campo & ": Campo obrigatório ou preenchimento inválido"
+		Else
+			Return True
 		End If
 	End Function
 

@@ -950,7 +950,7 @@ Partial Class frmMovimentacao
         'TabEstadoCivilBindingSource
         '
         Me.TabEstadoCivilBindingSource.DataMember = "tabEstadoCivil"
-        Me.TabEstadoCivilBindingSource.DataSource = Me.JalleRoBindingSource
+        Me.TabEstadoCivilBindingSource.DataSource = Me.JalleRo
         '
         'JalleRoBindingSource
         '
@@ -970,7 +970,7 @@ Partial Class frmMovimentacao
         'TabGrauParentescoBindingSource
         '
         Me.TabGrauParentescoBindingSource.DataMember = "tabGrauParentesco"
-        Me.TabGrauParentescoBindingSource.DataSource = Me.JalleRoBindingSource
+        Me.TabGrauParentescoBindingSource.DataSource = Me.JalleRo
         '
         'cbxTipoMov
         '
@@ -1063,7 +1063,7 @@ Partial Class frmMovimentacao
         'TabTipoContratacaoBindingSource
         '
         Me.TabTipoContratacaoBindingSource.DataMember = "tabTipoContratacao"
-        Me.TabTipoContratacaoBindingSource.DataSource = Me.JalleRoBindingSource
+        Me.TabTipoContratacaoBindingSource.DataSource = Me.JalleRo
         '
         'cbxPlano
         '
@@ -1078,7 +1078,7 @@ Partial Class frmMovimentacao
         'TabPlanoBindingSource
         '
         Me.TabPlanoBindingSource.DataMember = "tabPlano"
-        Me.TabPlanoBindingSource.DataSource = Me.JalleRoBindingSource
+        Me.TabPlanoBindingSource.DataSource = Me.JalleRo
         '
         'txtNomeMae
         '
@@ -1329,7 +1329,7 @@ Partial Class frmMovimentacao
         'TabUPBindingSource
         '
         Me.TabUPBindingSource.DataMember = "tabUP"
-        Me.TabUPBindingSource.DataSource = Me.JalleRoBindingSource
+        Me.TabUPBindingSource.DataSource = Me.JalleRo
         '
         'cbxDepartamento
         '
@@ -1344,7 +1344,7 @@ Partial Class frmMovimentacao
         'TabDepartamentoBindingSource
         '
         Me.TabDepartamentoBindingSource.DataMember = "tabDepartamento"
-        Me.TabDepartamentoBindingSource.DataSource = Me.JalleRoBindingSource
+        Me.TabDepartamentoBindingSource.DataSource = Me.JalleRo
         '
         'Label34
         '
@@ -1586,7 +1586,7 @@ Partial Class frmMovimentacao
         'TabUFBindingSource
         '
         Me.TabUFBindingSource.DataMember = "tabUF"
-        Me.TabUFBindingSource.DataSource = Me.JalleRoBindingSource
+        Me.TabUFBindingSource.DataSource = Me.JalleRo
         '
         'txtBairro
         '
@@ -1826,7 +1826,7 @@ Partial Class frmMovimentacao
         'TabUFBindingSource1
         '
         Me.TabUFBindingSource1.DataMember = "tabUF"
-        Me.TabUFBindingSource1.DataSource = Me.JalleRoBindingSource
+        Me.TabUFBindingSource1.DataSource = Me.JalleRo
         '
         'VelnenixPATableAdapter
         '

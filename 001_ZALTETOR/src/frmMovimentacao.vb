@@ -58,10 +58,9 @@ Partial Public Class frmMovimentacao
     ''' </summary>
     Private AcaoNovo As Boolean
     ''' <summary>
-    ''' PA starts as Nothing until assigned, so any member reached through it before then throws
-    ''' NullReferenceException.
+    ''' The record that Salvar writes, one for the life of the form.
     ''' </summary>
-    Private PA As clsPA
+    Private PA As New clsPA
 
 End Class
 End Namespace
