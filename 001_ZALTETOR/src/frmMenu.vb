@@ -50,9 +50,9 @@ Public Class frmMenu
         Dim achou As Boolean
         Dim codTitular As String
         Dim coddep As String
-        'o grid contexto começa na coluna 0, entao aqui esta o codigo de titular e o tipo de dependente
+        'o grid contexto começa na coluna 0, entao aqui esta o codigo de titular e o nome
         codTitular = VelnenixPADataGridView.CurrentRow.Cells(2).Value
-        coddep = VelnenixPADataGridView.CurrentRow.Cells(4).Value
+        coddep = VelnenixPADataGridView.CurrentRow.Cells(3).Value
 
         ' When nothing matches, the edit form is not opened and only a message is shown.
         achou = c.CarregaDados(codTitular, coddep)

@@ -45,19 +45,12 @@ Public Class MovimentacaoTests
         mov.txtTelResidencial.Text = "1133334444"
     End Sub
 
-    Friend Shared Function Salvar(ByVal botao As Button, ByVal ParamArray respostas As String()) As List(Of String)
-        Using janelas As New Respostas(respostas)
-            botao.PerformClick()
-            Return janelas.Mensagens
-        End Using
-    End Function
-
     <Fact>
     Public Sub NovoTitularEGravadoComOCodigoNovo()
         Assert.Equal({"TITULAR", "FILHO"}, mov.cbxParentesco.Items.Cast(Of Object)().Select(Function(item) mov.cbxParentesco.GetItemText(item)))
         PreencherTitular(mov, "MARIA DE SOUZA", "52998224725")
 
-        Assert.Equal({"Salvo com sucesso!"}, Salvar(mov.btnGra))
+        Assert.Equal({"Salvo com sucesso!"}, Clicar(mov.btnGra))
 
         Dim gravado As New clsPA
         Assert.True(gravado.CarregaDados("4711", "MARIA DE SOUZA"))
@@ -71,7 +64,7 @@ Public Class MovimentacaoTests
     Public Sub NomeQueFaltaECpfErradoNaoGravam()
         PreencherTitular(mov, "", "52998224724")
 
-        Dim mensagens As List(Of String) = Salvar(mov.btnGra)
+        Dim mensagens As List(Of String) = Clicar(mov.btnGra)
 
         Assert.Contains("Nome: Campo obrigatório", mensagens.Single())
         Assert.Contains("CPF: CPF inválido", mensagens.Single())
@@ -82,7 +75,7 @@ Public Class MovimentacaoTests
     <Fact>
     Public Sub RegistroDaGradeEAtualizadoSemOutraLinha()
         PreencherTitular(mov, "MARIA DE SOUZA", "52998224725")
-        Salvar(mov.btnGra)
+        Clicar(mov.btnGra)
         Dim codigo As String = mov.txtCodigo.Text
         mov.btnAddBen.PerformClick()
         Assert.Equal("", mov.txtNome.Text)
@@ -92,7 +85,7 @@ Public Class MovimentacaoTests
         Assert.Equal(codigo, mov.txtCodigo.Text)
         Assert.Equal("RUA DAS FLORES", mov.txtEndereco.Text)
         mov.txtEndereco.Text = "RUA NOVA"
-        Assert.Equal({"Salvo com sucesso!"}, Salvar(mov.btnGra))
+        Assert.Equal({"Salvo com sucesso!"}, Clicar(mov.btnGra))
 
         Dim gravado As New clsPA
         Assert.True(gravado.CarregaDados("4711", "MARIA DE SOUZA"))
@@ -100,7 +93,7 @@ Public Class MovimentacaoTests
         Assert.Equal(1, New clsPA().Total("Alterado"))
         Assert.Equal(1, mov.VelnenixPADataGridView.Rows.Count)
 
-        Salvar(mov.btnSai, "No")
+        Clicar(mov.btnSai, "No")
         Assert.Equal({"MARIA DE SOUZA"}, Coluna(menu.VelnenixPADataGridView, 3))
     End Sub
 End Class

@@ -7,14 +7,37 @@ Imports System.Reflection
 ''' </summary>
 Friend Module Programa
 
+    Private dialogos As Respostas
+
     ''' <summary>
-    ''' A new, empty DataDirectory: the program creates its database there.
+    ''' A new, empty DataDirectory: the program creates its database there. From now on the
+    ''' program's modal windows are answered, so that none waits for a user.
     ''' </summary>
     Function NovaPasta() As String
         Dim pasta As String = Path.Combine(Path.GetTempPath(), "zaltetor-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(pasta)
         AppDomain.CurrentDomain.SetData("DataDirectory", pasta)
+        dialogos = New Respostas()
         Return pasta
+    End Function
+
+    ''' <summary>
+    ''' Runs acao, answering its modal windows with respostas in turn, and gives the texts of the
+    ''' message boxes that it showed.
+    ''' </summary>
+    Function Responder(ByVal acao As Action, ByVal ParamArray respostas As String()) As List(Of String)
+        Dim antes As Integer = dialogos.Mensagens.Count
+        dialogos.Fila = New Queue(Of String)(respostas)
+        acao()
+        Assert.Empty(dialogos.Fila)
+        Return dialogos.Mensagens.Skip(antes).ToList()
+    End Function
+
+    ''' <summary>
+    ''' Clicks a button or a menu item, as Responder runs acao.
+    ''' </summary>
+    Function Clicar(ByVal item As Object, ByVal ParamArray respostas As String()) As List(Of String)
+        Return Responder(Sub() item.PerformClick(), respostas)
     End Function
 
     ''' <summary>
@@ -30,6 +53,7 @@ Friend Module Programa
     ''' Closes every window, so the next test gets new default instances.
     ''' </summary>
     Sub FecharJanelas()
+        dialogos.Dispose()
         For Each janela As Form In Application.OpenForms.Cast(Of Form)().ToList()
             janela.Dispose()
         Next
@@ -50,7 +74,7 @@ Friend Module Programa
 End Module
 
 ''' <summary>
-''' While it lives, answers in turn each modal window that the program opens: a message box with
+''' While it lives, answers each modal window that the program opens: a message box with
 ''' the button that the next answer names (else its first button), an InputBox or a file dialog
 ''' with the next answer as its text. The text of each message box is kept in Mensagens.
 ''' </summary>
@@ -58,20 +82,13 @@ Friend NotInheritable Class Respostas
     Implements IDisposable
 
     Public ReadOnly Mensagens As New List(Of String)
-    Private ReadOnly fila As Queue(Of String)
+    Public Fila As New Queue(Of String)
     Private WithEvents relogio As New Timer() With {.Interval = 50}
     Private respondida As Form
 
-    Sub New(ByVal ParamArray respostas As String())
-        fila = New Queue(Of String)(respostas)
+    Sub New()
         relogio.Start()
     End Sub
-
-    ReadOnly Property Restantes() As Integer
-        Get
-            Return fila.Count
-        End Get
-    End Property
 
     Private Sub Responder() Handles relogio.Tick
         Dim janela As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
@@ -81,11 +98,13 @@ Friend NotInheritable Class Respostas
         Dim texto As FieldInfo = janela.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         If texto IsNot Nothing Then
             Mensagens.Add(CStr(texto.GetValue(janela)))
-            Dim botao As Button = botoes.FirstOrDefault(Function(b) fila.Count > 0 AndAlso b.Text = fila.Peek())
-            If botao Is Nothing Then botao = botoes(0) Else fila.Dequeue()
+            Dim botao As Button = botoes.FirstOrDefault(Function(b) Fila.Count > 0 AndAlso b.Text = Fila.Peek())
+            If botao Is Nothing Then botao = botoes(0) Else Fila.Dequeue()
             botao.PerformClick()
+        ElseIf Fila.Count = 0 Then
+            botoes.First(Function(b) b.Text = "Cancel").PerformClick()
         Else
-            janela.Controls.Cast(Of Control)().First(Function(c) TypeOf c Is TextBox OrElse TypeOf c Is ComboBox).Text = fila.Dequeue()
+            janela.Controls.Cast(Of Control)().First(Function(c) TypeOf c Is TextBox OrElse TypeOf c Is ComboBox).Text = Fila.Dequeue()
             botoes.First(Function(b) b.Text = "OK" OrElse b.Text = "Open").PerformClick()
         End If
     End Sub
