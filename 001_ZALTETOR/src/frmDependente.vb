@@ -122,15 +122,9 @@ Public Class frmDependente
             Exit Sub
         End If
 
-        Dim GravaTipo As String
-
-        ' Whether the record is saved as new or as an update depends only on the code box of the
-        ' movement window, not on anything entered here.
-        If My.Forms.frmMovimentacao.txtCodigo.Text = "" Then
-            GravaTipo = "Novo"
-        Else
-            GravaTipo = "Atualizar"
-        End If
+        ' A dependent is always a new row. The code box of the movement window holds the holder's
+        ' key, not this record's.
+        Dim GravaTipo As String = "Novo"
 
         If PADep.Gravar(GravaTipo) = True Then
             MessageBox.Show("Salvo com sucesso!")
