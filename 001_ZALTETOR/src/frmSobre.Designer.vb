@@ -1,4 +1,5 @@
 Namespace ZALTETOR
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial NotInheritable Class frmSobre
     Inherits System.Windows.Forms.Form
 

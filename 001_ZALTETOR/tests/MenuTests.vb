@@ -52,4 +52,42 @@ Public Class MenuTests
         Assert.Equal(1, New clsPA().Total("Alterado"))
         Assert.Equal({"MARIA DE SOUZA"}, Coluna(menu.VelnenixPADataGridView, 3))
     End Sub
+
+    <Fact>
+    Public Sub ParaTxtGravaUmaLinhaPorRegistroESubstituiOArquivo()
+        Gravar("123", "MARIA DA SILVA", "TITULAR")
+        Gravar("123", "JOAO DA SILVA", "FILHO")
+        Dim menu As frmMenu = Janelas.frmMenu
+        menu.Show()
+        Dim pasta As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.GetData("DataDirectory")
+        Try
+            Assert.Equal({"Arquivo Texto gerado com sucesso."}, Clicar(menu.ParaTXTToolStripMenuItem))
+            Assert.Equal({"Arquivo expPA.txt excluido...", "Arquivo Texto gerado com sucesso."}, Clicar(menu.ParaTXTToolStripMenuItem))
+
+            Dim linhas As String() = File.ReadAllLines("expPA.txt")
+            Assert.Equal(2, linhas.Length)
+            Assert.StartsWith("1||123|MARIA DA SILVA|TITULAR|", linhas(0))
+            Assert.Equal(menu.VelnenixPADataGridView.Columns.Count, linhas(1).Count(Function(c) c = "|"c))
+        Finally
+            Environment.CurrentDirectory = pasta
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SobreMostraOsDadosDoAssemblyEFechaComOkOuEsc()
+        Dim menu As frmMenu = Janelas.frmMenu
+        menu.Show()
+        Assert.Empty(Clicar(menu.SobreToolStripMenuItem))
+
+        Dim sobre As frmSobre = Janelas.frmSobre
+        Dim informacao As Reflection.Assembly = GetType(frmSobre).Assembly
+        Assert.True(sobre.Visible)
+        Assert.Equal("About App", sobre.Text)
+        Assert.Equal({"App", "Version " & informacao.GetName().Version.ToString(), "App"}, {sobre.LabelProductName.Text, sobre.LabelVersion.Text, sobre.LabelCompanyName.Text})
+        Assert.NotNull(sobre.LogoPictureBox.Image)
+        Assert.Same(sobre.OKButton, sobre.CancelButton)
+        sobre.OKButton.PerformClick()
+        Assert.False(sobre.Visible)
+    End Sub
 End Class
