@@ -60,7 +60,14 @@ Friend Module Programa
     End Sub
 
     Function Coluna(ByVal grade As DataGridView, ByVal indice As Integer) As String()
-        Return grade.Rows.Cast(Of DataGridViewRow)().Select(Function(linha) CStr(linha.Cells(indice).Value)).ToArray()
+        Return grade.Rows.Cast(Of DataGridViewRow)().Where(Function(linha) Not linha.IsNewRow).Select(Function(linha) CStr(linha.Cells(indice).Value)).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Each row of the table as its fields joined by spaces.
+    ''' </summary>
+    Function Linhas(ByVal tabela As DataTable) As String()
+        Return tabela.Rows.Cast(Of DataRow)().Select(Function(linha) String.Join(" ", linha.ItemArray)).ToArray()
     End Function
 
     ''' <summary>
@@ -84,16 +91,16 @@ Friend NotInheritable Class Respostas
     Public ReadOnly Mensagens As New List(Of String)
     Public Fila As New Queue(Of String)
     Private WithEvents relogio As New Timer() With {.Interval = 50}
-    Private respondida As Form
+    Private ReadOnly respondidas As New HashSet(Of Form)
 
     Sub New()
         relogio.Start()
     End Sub
 
     Private Sub Responder() Handles relogio.Tick
-        Dim janela As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
-        If janela Is Nothing OrElse janela Is respondida Then Return
-        respondida = janela
+        Dim janela As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not respondidas.Contains(f))
+        If janela Is Nothing Then Return
+        respondidas.Add(janela)
         Dim botoes As List(Of Button) = janela.Controls.OfType(Of Button)().ToList()
         Dim texto As FieldInfo = janela.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         If texto IsNot Nothing Then
@@ -104,7 +111,7 @@ Friend NotInheritable Class Respostas
         ElseIf Fila.Count = 0 Then
             botoes.First(Function(b) b.Text = "Cancel").PerformClick()
         Else
-            janela.Controls.Cast(Of Control)().First(Function(c) TypeOf c Is TextBox OrElse TypeOf c Is ComboBox).Text = Fila.Dequeue()
+            janela.Controls.Cast(Of Control)().First(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)).Text = Fila.Dequeue()
             botoes.First(Function(b) b.Text = "OK" OrElse b.Text = "Open").PerformClick()
         End If
     End Sub
