@@ -1826,7 +1826,7 @@ Partial Class frmMovimentacao
         'TabUFBindingSource1
         '
         Me.TabUFBindingSource1.DataMember = "tabUF"
-        Me.TabUFBindingSource1.DataSource = Me.JalleRo
+        Me.TabUFBindingSource1.DataSource = Me.JalleRoBindingSource
         '
         'VelnenixPATableAdapter
         '
