@@ -30,7 +30,7 @@ Public Class MovimentacaoTests
         mov.txtNome.Text = nome
         mov.txtDataNasc.Text = "01021980"
         mov.txtDataAdm.Text = "01032000"
-        mov.txtDataExclusao.Text = "01012030"
+        mov.txtDataExclusao.Text = "31122030"
         mov.cbxSexo.Text = "FEMININO"
         mov.cbxEstadoCivil.Text = "CASADO"
         mov.txtRG.Text = "1234567"
@@ -55,7 +55,7 @@ Public Class MovimentacaoTests
         Dim gravado As New clsPA
         Assert.True(gravado.CarregaDados("4711", "MARIA DE SOUZA"))
         Assert.Equal(gravado.codigo, mov.txtCodigo.Text)
-        Assert.Equal(mov.txtCPF.Text, gravado.cpf)
+        Assert.Equal({"529.982.247-25", "31/12/2030"}, {gravado.cpf, gravado.dataValidade})
         Assert.Equal({"MARIA DE SOUZA"}, Coluna(mov.VelnenixPADataGridView, 1))
         Assert.True(mov.btnAddDep.Enabled)
     End Sub
