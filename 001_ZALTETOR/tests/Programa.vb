@@ -71,11 +71,11 @@ Friend Module Programa
     End Function
 
     ''' <summary>
-    ''' Raises the grid's CellContentDoubleClick on a row, as a double-click on its content does.
+    ''' Raises the grid's CellDoubleClick on a row, as a double-click on a cell does under Mono.
     ''' </summary>
     Sub DuploClique(ByVal grade As DataGridView, ByVal linha As Integer)
         grade.CurrentCell = grade.Rows(linha).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
-        GetType(DataGridView).GetMethod("OnCellContentDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance) _
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance) _
             .Invoke(grade, New Object() {New DataGridViewCellEventArgs(grade.CurrentCell.ColumnIndex, linha)})
     End Sub
 End Module
