@@ -7,6 +7,20 @@ Public Class frmDependente
     Dim PADep As New clsPA
     Dim validar As New clsValidar
 
+    ''' <summary>
+    ''' The lists show the lookup tables that frmMovimentacao holds filled, and start with nothing
+    ''' chosen, as frmMovimentacao's do after its Load. With no index chosen, picking the first
+    ''' item fills the box too.
+    ''' </summary>
+    Private Sub frmDependente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.cbxTipoMov.DataSource = My.Forms.frmMovimentacao.JalleRo.tabTipoMovimento
+        Me.cbxParentesco.DataSource = My.Forms.frmMovimentacao.JalleRo.tabGrauParentesco
+        Me.cbxEstadoCivil.DataSource = My.Forms.frmMovimentacao.JalleRo.tabEstadoCivil
+        Me.cbxTipoMov.SelectedIndex = -1
+        Me.cbxParentesco.SelectedIndex = -1
+        Me.cbxEstadoCivil.SelectedIndex = -1
+    End Sub
+
     Private Sub btCan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCan.Click
         Me.Close()
     End Sub
