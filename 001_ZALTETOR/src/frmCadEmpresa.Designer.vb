@@ -143,6 +143,7 @@ Partial Class frmCadEmpresa
         '
         'TabUPDataGridView
         '
+        Me.TabUPDataGridView.AllowUserToAddRows = False
         Me.TabUPDataGridView.AutoGenerateColumns = False
         Me.TabUPDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.TabUPDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2})
@@ -205,6 +206,7 @@ Partial Class frmCadEmpresa
         '
         'DataGridView2
         '
+        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.AutoGenerateColumns = False
         Me.DataGridView2.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -254,6 +256,7 @@ Partial Class frmCadEmpresa
         '
         'DataGridView3
         '
+        Me.DataGridView3.AllowUserToAddRows = False
         Me.DataGridView3.AutoGenerateColumns = False
         Me.DataGridView3.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -310,6 +313,7 @@ Partial Class frmCadEmpresa
         '
         'TabEmpresaDataGridView
         '
+        Me.TabEmpresaDataGridView.AllowUserToAddRows = False
         Me.TabEmpresaDataGridView.AutoGenerateColumns = False
         Me.TabEmpresaDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.TabEmpresaDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4})

@@ -211,6 +211,7 @@ Partial Class frmCadParam
         '
         'TabEstadoCivilDataGridView
         '
+        Me.TabEstadoCivilDataGridView.AllowUserToAddRows = False
         Me.TabEstadoCivilDataGridView.AutoGenerateColumns = False
         Me.TabEstadoCivilDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.TabEstadoCivilDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4})
@@ -272,6 +273,7 @@ Partial Class frmCadParam
         '
         'TabTipoMovimentoDataGridView
         '
+        Me.TabTipoMovimentoDataGridView.AllowUserToAddRows = False
         Me.TabTipoMovimentoDataGridView.AutoGenerateColumns = False
         Me.TabTipoMovimentoDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.TabTipoMovimentoDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2})
@@ -324,6 +326,7 @@ Partial Class frmCadParam
         '
         'TabTipoContratacaoDataGridView
         '
+        Me.TabTipoContratacaoDataGridView.AllowUserToAddRows = False
         Me.TabTipoContratacaoDataGridView.AutoGenerateColumns = False
         Me.TabTipoContratacaoDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.TabTipoContratacaoDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6})
@@ -376,6 +379,7 @@ Partial Class frmCadParam
         '
         'TabGrauParentescoDataGridView
         '
+        Me.TabGrauParentescoDataGridView.AllowUserToAddRows = False
         Me.TabGrauParentescoDataGridView.AutoGenerateColumns = False
         Me.TabGrauParentescoDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.TabGrauParentescoDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8})
@@ -428,6 +432,7 @@ Partial Class frmCadParam
         '
         'TabUFDataGridView
         '
+        Me.TabUFDataGridView.AllowUserToAddRows = False
         Me.TabUFDataGridView.AutoGenerateColumns = False
         Me.TabUFDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.TabUFDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10})
@@ -480,6 +485,7 @@ Partial Class frmCadParam
         '
         'TabPlanoDataGridView
         '
+        Me.TabPlanoDataGridView.AllowUserToAddRows = False
         Me.TabPlanoDataGridView.AutoGenerateColumns = False
         Me.TabPlanoDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.TabPlanoDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12})

@@ -34,16 +34,41 @@ Public Class CadastroTests
         Assert.Equal(3, mensagens.Count)
         Assert.Equal(vbCr & "XX ERRADO" & vbCr & "01 REPETIDO", mensagens.Last())
         Assert.Equal({"1 SOLTEIRO", "2 CASADO"}, Linhas(cadastro.JalleRo.tabEstadoCivil))
+        Assert.Equal({"SOLTEIRO", "CASADO"}, Coluna(cadastro.TabEstadoCivilDataGridView, 1))
+    End Sub
+
+    <Fact>
+    Public Sub ParametrosMostramAsLinhasGravadasEGravamACelulaAlterada()
+        Dim parametro As New clsParametro
+        parametro.Gravar("EstadoCivil", "1", "SOLTEIRO")
+        parametro.Gravar("EstadoCivil", "2", "CASADO")
+        menu.ParâmetrosToolStripMenuItem.PerformClick()
+        Dim grade As DataGridView = Janelas.frmCadParam.TabEstadoCivilDataGridView
+
+        Assert.Equal(2, grade.Rows.Count)
+        Assert.Equal({"SOLTEIRO", "CASADO"}, Coluna(grade, 1))
+        grade.CurrentCell = grade.Rows(1).Cells(1)
+        grade.BeginEdit(True)
+        grade.EditingControl.Text = "CASADA"
+        grade.EndEdit()
+        Assert.Empty(Clicar(Janelas.frmCadParam.btnGra))
+
+        Dim tabela As New jalleRo.tabEstadoCivilDataTable
+        Call New jalleRoTableAdapters.tabEstadoCivilTableAdapter().Fill(tabela)
+        Assert.Equal({"1 SOLTEIRO", "2 CASADA"}, Linhas(tabela))
     End Sub
 
     <Fact>
     Public Sub EmpresaImportaAsEmpresas()
+        Call New clsParametro().Gravar("UP", "7", "UNIDADE SUL")
         menu.EmpresaToolStripMenuItem.PerformClick()
         Dim cadastro As frmCadEmpresa = Janelas.frmCadEmpresa
+        Assert.Equal({"UNIDADE SUL"}, Coluna(cadastro.TabUPDataGridView, 1))
 
         Assert.Empty(Clicar(cadastro.btImpEmp, Arquivo("001ACME LTDA", "002BETA SA"), "0", "3", "3"))
 
         Assert.Equal({"1 ACME LTDA", "2 BETA SA"}, Linhas(cadastro.JalleRo.tabEmpresa))
+        Assert.Equal({"ACME LTDA", "BETA SA"}, Coluna(cadastro.TabEmpresaDataGridView, 1))
     End Sub
 
     <Fact>
