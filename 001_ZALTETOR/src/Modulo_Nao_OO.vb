@@ -232,7 +232,7 @@ Module Modulo_Nao_OO
     Public Function CarregaDATASET_ChaveComposta(ByVal sql As String) As DataTable
         Dim Dt As New OleDb.OleDbDataAdapter(sql, objcon)
 
-        objDS.Clear()
+        objDS.Tables.Clear()
         Dt.Fill(objDS, 0)
         objDT = objDS.Tables(0)
         Return objDT
