@@ -55,6 +55,9 @@ Public Class clsParametro
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return False
+        Finally
+            cmd.Dispose()
+            conn.Dispose()
         End Try
 
     End Function
