@@ -38,12 +38,13 @@ Public Class frmCadEmpresa
         OpenFileDialog1.Filter = "Text File (*.txt) | *.txt"
         OpenFileDialog1.AddExtension = True
         OpenFileDialog1.InitialDirectory = "C:\"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         nomeArquivo = OpenFileDialog1.FileName
-        ' Only File.Exists on FileName decides whether to import; the dialog's result is not
-        ' checked.
+        ' A cancelled dialog ends the import; otherwise File.Exists on FileName decides whether
+        ' to import.
         If File.Exists(nomeArquivo) = True Then
             ArquivoLeitura = New StreamReader(nomeArquivo)
+            Try
             linha = ArquivoLeitura.ReadLine
             mensagem = ""
 
@@ -75,7 +76,9 @@ Public Class frmCadEmpresa
 
             Loop
 
+            Finally
             ArquivoLeitura.Close()
+            End Try
             If mensagem.Equals("") = False Then
                 MessageBox.Show(mensagem)
             End If
@@ -100,10 +103,11 @@ Public Class frmCadEmpresa
         OpenFileDialog1.Filter = "Text File (*.txt) | *.txt"
         OpenFileDialog1.AddExtension = True
         OpenFileDialog1.InitialDirectory = "C:\"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         nomeArquivo = OpenFileDialog1.FileName
         If File.Exists(nomeArquivo) = True Then
             ArquivoLeitura = New StreamReader(nomeArquivo)
+            Try
             linha = ArquivoLeitura.ReadLine
             mensagem = ""
 
@@ -125,7 +129,9 @@ Public Class frmCadEmpresa
 
             Loop
 
+            Finally
             ArquivoLeitura.Close()
+            End Try
             If mensagem.Equals("") = False Then
                 MessageBox.Show(mensagem)
             End If
@@ -150,10 +156,11 @@ Public Class frmCadEmpresa
         OpenFileDialog1.Filter = "Text File (*.txt) | *.txt"
         OpenFileDialog1.AddExtension = True
         OpenFileDialog1.InitialDirectory = "C:\"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         nomeArquivo = OpenFileDialog1.FileName
         If File.Exists(nomeArquivo) = True Then
             ArquivoLeitura = New StreamReader(nomeArquivo)
+            Try
             linha = ArquivoLeitura.ReadLine
             mensagem = ""
 
@@ -175,7 +182,9 @@ Public Class frmCadEmpresa
 
             Loop
 
+            Finally
             ArquivoLeitura.Close()
+            End Try
             If mensagem.Equals("") = False Then
                 MessageBox.Show(mensagem)
             End If
@@ -235,10 +244,11 @@ Public Class frmCadEmpresa
         OpenFileDialog1.Filter = "Text File (*.txt) | *.txt"
         OpenFileDialog1.AddExtension = True
         OpenFileDialog1.InitialDirectory = "C:\"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         nomeArquivo = OpenFileDialog1.FileName
         If File.Exists(nomeArquivo) = True Then
             ArquivoLeitura = New StreamReader(nomeArquivo)
+            Try
             linha = ArquivoLeitura.ReadLine
             mensagem = ""
 
@@ -260,7 +270,9 @@ Public Class frmCadEmpresa
 
             Loop
 
+            Finally
             ArquivoLeitura.Close()
+            End Try
             If mensagem.Equals("") = False Then
                 MessageBox.Show(mensagem)
             End If
