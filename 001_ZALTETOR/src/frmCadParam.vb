@@ -30,11 +30,12 @@ Public Class frmCadParam
         OpenFileDialog1.Filter = "Text File (*.txt) | *.txt"
         OpenFileDialog1.AddExtension = True
         OpenFileDialog1.InitialDirectory = "C:\"
-        ' The dialog result is not checked. Only File.Exists decides whether the import runs.
-        OpenFileDialog1.ShowDialog()
+        ' A cancelled dialog ends the import; otherwise File.Exists decides whether it runs.
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         strArquivo = OpenFileDialog1.FileName()
         If System.IO.File.Exists(strArquivo) Then
             sr = New System.IO.StreamReader(strArquivo)
+            Try
             StrLinha = sr.ReadLine()
             StrMensagemErro = ""
             ' Positions are zero-based, as Substring expects. Example: with the line "01 Casado",
@@ -60,7 +61,9 @@ Public Class frmCadParam
                 End If
                 StrLinha = sr.ReadLine()
             End While
-            sr.Close()
+            Finally
+                sr.Close()
+            End Try
             If Not StrMensagemErro.Equals("") Then
                 MessageBox.Show(StrMensagemErro)
             End If
@@ -84,10 +87,11 @@ Public Class frmCadParam
         OpenFileDialog1.Filter = "Text File (*.txt) | *.txt"
         OpenFileDialog1.AddExtension = True
         OpenFileDialog1.InitialDirectory = "C:\"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         strArquivo = OpenFileDialog1.FileName()
         If System.IO.File.Exists(strArquivo) Then
             sr = New System.IO.StreamReader(strArquivo)
+            Try
             StrLinha = sr.ReadLine()
             StrMensagemErro = ""
             intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
@@ -102,7 +106,9 @@ Public Class frmCadParam
                 End If
                 StrLinha = sr.ReadLine()
             End While
-            sr.Close()
+            Finally
+                sr.Close()
+            End Try
             If Not StrMensagemErro.Equals("") Then
                 MessageBox.Show(StrMensagemErro)
             End If
@@ -124,10 +130,11 @@ Public Class frmCadParam
         OpenFileDialog1.Filter = "Text File (*.txt) | *.txt"
         OpenFileDialog1.AddExtension = True
         OpenFileDialog1.InitialDirectory = "C:\"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         strArquivo = OpenFileDialog1.FileName()
         If System.IO.File.Exists(strArquivo) Then
             sr = New System.IO.StreamReader(strArquivo)
+            Try
             StrLinha = sr.ReadLine()
             StrMensagemErro = ""
             intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
@@ -142,7 +149,9 @@ Public Class frmCadParam
                 End If
                 StrLinha = sr.ReadLine()
             End While
-            sr.Close()
+            Finally
+                sr.Close()
+            End Try
             If Not StrMensagemErro.Equals("") Then
                 MessageBox.Show(StrMensagemErro)
             End If
@@ -164,10 +173,11 @@ Public Class frmCadParam
         OpenFileDialog1.Filter = "Text File (*.txt) | *.txt"
         OpenFileDialog1.AddExtension = True
         OpenFileDialog1.InitialDirectory = "C:\"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         strArquivo = OpenFileDialog1.FileName()
         If System.IO.File.Exists(strArquivo) Then
             sr = New System.IO.StreamReader(strArquivo)
+            Try
             StrLinha = sr.ReadLine()
             StrMensagemErro = ""
             intUF = Integer.Parse(InputBox("Informe a posição inicial para a UF." & Chr(13) & "Exemplo: " & StrLinha))
@@ -183,7 +193,9 @@ Public Class frmCadParam
                 End If
                 StrLinha = sr.ReadLine()
             End While
-            sr.Close()
+            Finally
+                sr.Close()
+            End Try
             If Not StrMensagemErro.Equals("") Then
                 MessageBox.Show(StrMensagemErro)
             End If
@@ -206,10 +218,11 @@ Public Class frmCadParam
         OpenFileDialog1.Filter = "Text File (*.txt) | *.txt"
         OpenFileDialog1.AddExtension = True
         OpenFileDialog1.InitialDirectory = "C:\"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         strArquivo = OpenFileDialog1.FileName()
         If System.IO.File.Exists(strArquivo) Then
             sr = New System.IO.StreamReader(strArquivo)
+            Try
             StrLinha = sr.ReadLine()
             StrMensagemErro = ""
             intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
@@ -224,7 +237,9 @@ Public Class frmCadParam
                 End If
                 StrLinha = sr.ReadLine()
             End While
-            sr.Close()
+            Finally
+                sr.Close()
+            End Try
             If Not StrMensagemErro.Equals("") Then
                 MessageBox.Show(StrMensagemErro)
             End If
@@ -246,10 +261,11 @@ Public Class frmCadParam
         OpenFileDialog1.Filter = "Text File (*.txt) | *.txt"
         OpenFileDialog1.AddExtension = True
         OpenFileDialog1.InitialDirectory = "C:\"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         strArquivo = OpenFileDialog1.FileName()
         If System.IO.File.Exists(strArquivo) Then
             sr = New System.IO.StreamReader(strArquivo)
+            Try
             StrLinha = sr.ReadLine()
             StrMensagemErro = ""
             intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
@@ -264,7 +280,9 @@ Public Class frmCadParam
                 End If
                 StrLinha = sr.ReadLine()
             End While
-            sr.Close()
+            Finally
+                sr.Close()
+            End Try
             If Not StrMensagemErro.Equals("") Then
                 MessageBox.Show(StrMensagemErro)
             End If
