@@ -26,6 +26,7 @@ Public Class frmDependente
     End Sub
 
     Private Sub btGra_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btGra.Click
+        validar = New clsValidar
 
         PADep.versao = "11"
         PADep.tipoServico = ""
