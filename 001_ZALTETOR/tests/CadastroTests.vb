@@ -35,6 +35,10 @@ Public Class CadastroTests
         Assert.Equal(vbCr & "XX ERRADO" & vbCr & "01 REPETIDO", mensagens.Last())
         Assert.Equal({"1 SOLTEIRO", "2 CASADO"}, Linhas(cadastro.JalleRo.tabEstadoCivil))
         Assert.Equal({"SOLTEIRO", "CASADO"}, Coluna(cadastro.TabEstadoCivilDataGridView, 1))
+
+        ' A cancelled dialog imports nothing, not the file chosen before.
+        Assert.Empty(Clicar(cadastro.btImpParent))
+        Assert.Empty(cadastro.JalleRo.tabGrauParentesco.Rows)
     End Sub
 
     <Fact>
@@ -69,6 +73,9 @@ Public Class CadastroTests
 
         Assert.Equal({"1 ACME LTDA", "2 BETA SA"}, Linhas(cadastro.JalleRo.tabEmpresa))
         Assert.Equal({"ACME LTDA", "BETA SA"}, Coluna(cadastro.TabEmpresaDataGridView, 1))
+
+        Assert.Empty(Clicar(cadastro.btImpEmp))
+        Assert.Equal({"1 ACME LTDA", "2 BETA SA"}, Linhas(cadastro.JalleRo.tabEmpresa))
     End Sub
 
     <Fact>

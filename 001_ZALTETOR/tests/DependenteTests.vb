@@ -60,7 +60,7 @@ Public Class DependenteTests
     End Sub
 
     <Fact>
-    Public Sub DependenteSemNomeNaoEGravado()
+    Public Sub DependenteSemNomeSoEGravadoDepoisDeCorrigido()
         Escolher()
         Dim mensagens As List(Of String) = Clicar(dependente.btGra)
 
@@ -68,5 +68,8 @@ Public Class DependenteTests
         Assert.True(dependente.Visible)
         mov.VelnenixPATableAdapter.FillByMatricula(mov.JalleRo.velnenixPA, "4711")
         Assert.Equal({"MARIA DE SOUZA"}, Coluna(mov.VelnenixPADataGridView, 1))
+
+        dependente.txtNome.Text = "PEDRO DE SOUZA"
+        Assert.Equal({"Salvo com sucesso!"}, Clicar(dependente.btGra))
     End Sub
 End Class

@@ -98,6 +98,8 @@ Friend NotInheritable Class Respostas
     End Sub
 
     Private Sub Responder() Handles relogio.Tick
+        ' A file dialog shows the same window each time: once hidden, it is answered anew.
+        respondidas.RemoveWhere(Function(f) Not f.Visible)
         Dim janela As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not respondidas.Contains(f))
         If janela Is Nothing Then Return
         respondidas.Add(janela)
