@@ -1103,6 +1103,8 @@ Public Class clsPA
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return False
+        Finally
+            objConn.Dispose()
         End Try
 
     End Function
@@ -1211,6 +1213,8 @@ Public Class clsPA
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return False
+        Finally
+            objConn.Dispose()
         End Try
 
     End Function
@@ -1341,6 +1345,8 @@ Public Class clsPA
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return False
+        Finally
+            objConn.Dispose()
         End Try
     End Function
 
