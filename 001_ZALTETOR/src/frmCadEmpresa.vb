@@ -45,39 +45,39 @@ Public Class frmCadEmpresa
         If File.Exists(nomeArquivo) = True Then
             ArquivoLeitura = New StreamReader(nomeArquivo)
             Try
-            linha = ArquivoLeitura.ReadLine
-            mensagem = ""
-
-            ' The first line is the example shown in the prompt and is also imported. A cancelled
-            ' or non-numeric answer makes Integer.Parse throw before any line is read.
-            pos1 = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & linha))
-            cod2 = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & linha))
-            pos2 = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & linha))
-
-            ' In Visual Basic an empty string equals Nothing, so the first blank line ends the
-            ' import just as end of file does.
-            Do While linha <> Nothing
-
-                ' Substring offsets are zero-based. Example: for "0012ACME", pos1 = 0, cod2 = 4
-                ' and pos2 = 4 give cod "0012" and descr "ACME". A line shorter than pos1 + cod2,
-                ' or shorter than pos2, makes Substring throw and ends the import; lines already
-                ' passed to Gravar stay written.
-                cod = linha.Substring(pos1, cod2)
-                descr = linha.Substring(pos2)
-
-                If obj.Gravar("UP", cod, descr) = False Then
-                    ' Lines that Gravar rejects are collected, one per Chr(13), and shown together
-                    ' once the file is done.
-                    mensagem = mensagem & Chr(13) & linha
-                End If
-
-
                 linha = ArquivoLeitura.ReadLine
+                mensagem = ""
 
-            Loop
+                ' The first line is the example shown in the prompt and is also imported. A cancelled
+                ' or non-numeric answer makes Integer.Parse throw before any line is read.
+                pos1 = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & linha))
+                cod2 = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & linha))
+                pos2 = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & linha))
+
+                ' In Visual Basic an empty string equals Nothing, so the first blank line ends the
+                ' import just as end of file does.
+                Do While linha <> Nothing
+
+                    ' Substring offsets are zero-based. Example: for "0012ACME", pos1 = 0, cod2 = 4
+                    ' and pos2 = 4 give cod "0012" and descr "ACME". A line shorter than pos1 + cod2,
+                    ' or shorter than pos2, makes Substring throw and ends the import; lines already
+                    ' passed to Gravar stay written.
+                    cod = linha.Substring(pos1, cod2)
+                    descr = linha.Substring(pos2)
+
+                    If obj.Gravar("UP", cod, descr) = False Then
+                        ' Lines that Gravar rejects are collected, one per Chr(13), and shown together
+                        ' once the file is done.
+                        mensagem = mensagem & Chr(13) & linha
+                    End If
+
+
+                    linha = ArquivoLeitura.ReadLine
+
+                Loop
 
             Finally
-            ArquivoLeitura.Close()
+                ArquivoLeitura.Close()
             End Try
             If mensagem.Equals("") = False Then
                 MessageBox.Show(mensagem)
@@ -108,29 +108,29 @@ Public Class frmCadEmpresa
         If File.Exists(nomeArquivo) = True Then
             ArquivoLeitura = New StreamReader(nomeArquivo)
             Try
-            linha = ArquivoLeitura.ReadLine
-            mensagem = ""
-
-            pos1 = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & linha))
-            cod2 = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & linha))
-            pos2 = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & linha))
-
-            Do While linha <> Nothing
-
-                cod = linha.Substring(pos1, cod2)
-                descr = linha.Substring(pos2)
-
-                If obj.Gravar("Local", cod, descr) = False Then
-                    mensagem = mensagem & Chr(13) & linha
-                End If
-
-
                 linha = ArquivoLeitura.ReadLine
+                mensagem = ""
 
-            Loop
+                pos1 = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & linha))
+                cod2 = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & linha))
+                pos2 = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & linha))
+
+                Do While linha <> Nothing
+
+                    cod = linha.Substring(pos1, cod2)
+                    descr = linha.Substring(pos2)
+
+                    If obj.Gravar("Local", cod, descr) = False Then
+                        mensagem = mensagem & Chr(13) & linha
+                    End If
+
+
+                    linha = ArquivoLeitura.ReadLine
+
+                Loop
 
             Finally
-            ArquivoLeitura.Close()
+                ArquivoLeitura.Close()
             End Try
             If mensagem.Equals("") = False Then
                 MessageBox.Show(mensagem)
@@ -161,29 +161,29 @@ Public Class frmCadEmpresa
         If File.Exists(nomeArquivo) = True Then
             ArquivoLeitura = New StreamReader(nomeArquivo)
             Try
-            linha = ArquivoLeitura.ReadLine
-            mensagem = ""
-
-            pos1 = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & linha))
-            cod2 = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & linha))
-            pos2 = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & linha))
-
-            Do While linha <> Nothing
-
-                cod = linha.Substring(pos1, cod2)
-                descr = linha.Substring(pos2)
-
-                If obj.Gravar("Departamento", cod, descr) = False Then
-                    mensagem = mensagem & Chr(13) & linha
-                End If
-
-
                 linha = ArquivoLeitura.ReadLine
+                mensagem = ""
 
-            Loop
+                pos1 = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & linha))
+                cod2 = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & linha))
+                pos2 = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & linha))
+
+                Do While linha <> Nothing
+
+                    cod = linha.Substring(pos1, cod2)
+                    descr = linha.Substring(pos2)
+
+                    If obj.Gravar("Departamento", cod, descr) = False Then
+                        mensagem = mensagem & Chr(13) & linha
+                    End If
+
+
+                    linha = ArquivoLeitura.ReadLine
+
+                Loop
 
             Finally
-            ArquivoLeitura.Close()
+                ArquivoLeitura.Close()
             End Try
             If mensagem.Equals("") = False Then
                 MessageBox.Show(mensagem)
@@ -249,29 +249,29 @@ Public Class frmCadEmpresa
         If File.Exists(nomeArquivo) = True Then
             ArquivoLeitura = New StreamReader(nomeArquivo)
             Try
-            linha = ArquivoLeitura.ReadLine
-            mensagem = ""
-
-            pos1 = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & linha))
-            cod2 = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & linha))
-            pos2 = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & linha))
-
-            Do While linha <> Nothing
-
-                cod = linha.Substring(pos1, cod2)
-                descr = linha.Substring(pos2)
-
-                If obj.Gravar("Empresa", cod, descr) = False Then
-                    mensagem = mensagem & Chr(13) & linha
-                End If
-
-
                 linha = ArquivoLeitura.ReadLine
+                mensagem = ""
 
-            Loop
+                pos1 = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & linha))
+                cod2 = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & linha))
+                pos2 = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & linha))
+
+                Do While linha <> Nothing
+
+                    cod = linha.Substring(pos1, cod2)
+                    descr = linha.Substring(pos2)
+
+                    If obj.Gravar("Empresa", cod, descr) = False Then
+                        mensagem = mensagem & Chr(13) & linha
+                    End If
+
+
+                    linha = ArquivoLeitura.ReadLine
+
+                Loop
 
             Finally
-            ArquivoLeitura.Close()
+                ArquivoLeitura.Close()
             End Try
             If mensagem.Equals("") = False Then
                 MessageBox.Show(mensagem)

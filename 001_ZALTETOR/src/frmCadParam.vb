@@ -36,31 +36,31 @@ Public Class frmCadParam
         If System.IO.File.Exists(strArquivo) Then
             sr = New System.IO.StreamReader(strArquivo)
             Try
-            StrLinha = sr.ReadLine()
-            StrMensagemErro = ""
-            ' Positions are zero-based, as Substring expects. Example: with the line "01 Casado",
-            ' code start 0, length 2 and description start 3 give "01" and "Casado". A blank,
-            ' cancelled or non-numeric answer makes Integer.Parse throw before any row is written.
-            intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-            tamanho = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-            intDescricao = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha))
-            ' In VB, comparing a String with Nothing treats Nothing as "". So an empty line ends
-            ' the loop just like end of file, and any lines after it are never read. Every line
-            ' must be at least intCodigo + tamanho characters long, or Substring throws and the
-            ' rest of the file is not imported.
-            While StrLinha <> Nothing
-                'Le o arquivo enquanto nao chegar ao final
-                strCodigo = StrLinha.Substring(intCodigo, tamanho)
-                ' The description runs from its start position to the end of the line, so any
-                ' trailing padding in the file is kept.
-                strDescricao = StrLinha.Substring(intDescricao)
-                ' A row Gravar rejects does not stop the import. The whole source line is
-                ' collected, and the lines are shown together afterwards, separated by Chr(13).
-                If Not Sistema.Gravar("EstadoCivil", strCodigo, strDescricao) Then
-                    StrMensagemErro = StrMensagemErro & Chr(13) & StrLinha
-                End If
                 StrLinha = sr.ReadLine()
-            End While
+                StrMensagemErro = ""
+                ' Positions are zero-based, as Substring expects. Example: with the line "01 Casado",
+                ' code start 0, length 2 and description start 3 give "01" and "Casado". A blank,
+                ' cancelled or non-numeric answer makes Integer.Parse throw before any row is written.
+                intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
+                tamanho = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
+                intDescricao = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha))
+                ' In VB, comparing a String with Nothing treats Nothing as "". So an empty line ends
+                ' the loop just like end of file, and any lines after it are never read. Every line
+                ' must be at least intCodigo + tamanho characters long, or Substring throws and the
+                ' rest of the file is not imported.
+                While StrLinha <> Nothing
+                    'Le o arquivo enquanto nao chegar ao final
+                    strCodigo = StrLinha.Substring(intCodigo, tamanho)
+                    ' The description runs from its start position to the end of the line, so any
+                    ' trailing padding in the file is kept.
+                    strDescricao = StrLinha.Substring(intDescricao)
+                    ' A row Gravar rejects does not stop the import. The whole source line is
+                    ' collected, and the lines are shown together afterwards, separated by Chr(13).
+                    If Not Sistema.Gravar("EstadoCivil", strCodigo, strDescricao) Then
+                        StrMensagemErro = StrMensagemErro & Chr(13) & StrLinha
+                    End If
+                    StrLinha = sr.ReadLine()
+                End While
             Finally
                 sr.Close()
             End Try
@@ -92,20 +92,20 @@ Public Class frmCadParam
         If System.IO.File.Exists(strArquivo) Then
             sr = New System.IO.StreamReader(strArquivo)
             Try
-            StrLinha = sr.ReadLine()
-            StrMensagemErro = ""
-            intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-            tamanho = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-            intDescricao = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha))
-            While StrLinha <> Nothing
-                'Le o arquivo enquanto nao chegar ao final
-                strCodigo = StrLinha.Substring(intCodigo, tamanho)
-                strDescricao = StrLinha.Substring(intDescricao)
-                If Not Sistema.Gravar("GrauParentesco", strCodigo, strDescricao) Then
-                    StrMensagemErro = StrMensagemErro & Chr(13) & StrLinha
-                End If
                 StrLinha = sr.ReadLine()
-            End While
+                StrMensagemErro = ""
+                intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
+                tamanho = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
+                intDescricao = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha))
+                While StrLinha <> Nothing
+                    'Le o arquivo enquanto nao chegar ao final
+                    strCodigo = StrLinha.Substring(intCodigo, tamanho)
+                    strDescricao = StrLinha.Substring(intDescricao)
+                    If Not Sistema.Gravar("GrauParentesco", strCodigo, strDescricao) Then
+                        StrMensagemErro = StrMensagemErro & Chr(13) & StrLinha
+                    End If
+                    StrLinha = sr.ReadLine()
+                End While
             Finally
                 sr.Close()
             End Try
@@ -135,20 +135,20 @@ Public Class frmCadParam
         If System.IO.File.Exists(strArquivo) Then
             sr = New System.IO.StreamReader(strArquivo)
             Try
-            StrLinha = sr.ReadLine()
-            StrMensagemErro = ""
-            intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-            tamanho = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-            intDescricao = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha))
-            While StrLinha <> Nothing
-                'Le o arquivo enquanto nao chegar ao final
-                strCodigo = StrLinha.Substring(intCodigo, tamanho)
-                strDescricao = StrLinha.Substring(intDescricao)
-                If Not Sistema.Gravar("TipoMovimento", strCodigo, strDescricao) Then
-                    StrMensagemErro = StrMensagemErro & Chr(13) & StrLinha
-                End If
                 StrLinha = sr.ReadLine()
-            End While
+                StrMensagemErro = ""
+                intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
+                tamanho = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
+                intDescricao = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha))
+                While StrLinha <> Nothing
+                    'Le o arquivo enquanto nao chegar ao final
+                    strCodigo = StrLinha.Substring(intCodigo, tamanho)
+                    strDescricao = StrLinha.Substring(intDescricao)
+                    If Not Sistema.Gravar("TipoMovimento", strCodigo, strDescricao) Then
+                        StrMensagemErro = StrMensagemErro & Chr(13) & StrLinha
+                    End If
+                    StrLinha = sr.ReadLine()
+                End While
             Finally
                 sr.Close()
             End Try
@@ -178,21 +178,21 @@ Public Class frmCadParam
         If System.IO.File.Exists(strArquivo) Then
             sr = New System.IO.StreamReader(strArquivo)
             Try
-            StrLinha = sr.ReadLine()
-            StrMensagemErro = ""
-            intUF = Integer.Parse(InputBox("Informe a posição inicial para a UF." & Chr(13) & "Exemplo: " & StrLinha))
-            ' A UF code is always taken as exactly two characters from the given start.
-            tamanho = 2
-            intEstado = Integer.Parse(InputBox("Informe a posição inicial para o nome do ESTADO." & Chr(13) & "Exemplo: " & StrLinha))
-            While StrLinha <> Nothing
-                'Le o arquivo enquanto nao chegar ao final
-                strUF = StrLinha.Substring(intUF, tamanho)
-                strEstado = StrLinha.Substring(intEstado)
-                If Not Sistema.Gravar("UF", strUF, strEstado) Then
-                    StrMensagemErro = StrMensagemErro & Chr(13) & StrLinha
-                End If
                 StrLinha = sr.ReadLine()
-            End While
+                StrMensagemErro = ""
+                intUF = Integer.Parse(InputBox("Informe a posição inicial para a UF." & Chr(13) & "Exemplo: " & StrLinha))
+                ' A UF code is always taken as exactly two characters from the given start.
+                tamanho = 2
+                intEstado = Integer.Parse(InputBox("Informe a posição inicial para o nome do ESTADO." & Chr(13) & "Exemplo: " & StrLinha))
+                While StrLinha <> Nothing
+                    'Le o arquivo enquanto nao chegar ao final
+                    strUF = StrLinha.Substring(intUF, tamanho)
+                    strEstado = StrLinha.Substring(intEstado)
+                    If Not Sistema.Gravar("UF", strUF, strEstado) Then
+                        StrMensagemErro = StrMensagemErro & Chr(13) & StrLinha
+                    End If
+                    StrLinha = sr.ReadLine()
+                End While
             Finally
                 sr.Close()
             End Try
@@ -223,20 +223,20 @@ Public Class frmCadParam
         If System.IO.File.Exists(strArquivo) Then
             sr = New System.IO.StreamReader(strArquivo)
             Try
-            StrLinha = sr.ReadLine()
-            StrMensagemErro = ""
-            intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-            tamanho = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-            intDescricao = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha))
-            While StrLinha <> Nothing
-                'Le o arquivo enquanto nao chegar ao final
-                strCodigo = StrLinha.Substring(intCodigo, tamanho)
-                strDescricao = StrLinha.Substring(intDescricao)
-                If Not Sistema.Gravar("TipoContratacao", strCodigo, strDescricao) Then
-                    StrMensagemErro = StrMensagemErro & Chr(13) & StrLinha
-                End If
                 StrLinha = sr.ReadLine()
-            End While
+                StrMensagemErro = ""
+                intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
+                tamanho = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
+                intDescricao = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha))
+                While StrLinha <> Nothing
+                    'Le o arquivo enquanto nao chegar ao final
+                    strCodigo = StrLinha.Substring(intCodigo, tamanho)
+                    strDescricao = StrLinha.Substring(intDescricao)
+                    If Not Sistema.Gravar("TipoContratacao", strCodigo, strDescricao) Then
+                        StrMensagemErro = StrMensagemErro & Chr(13) & StrLinha
+                    End If
+                    StrLinha = sr.ReadLine()
+                End While
             Finally
                 sr.Close()
             End Try
@@ -266,20 +266,20 @@ Public Class frmCadParam
         If System.IO.File.Exists(strArquivo) Then
             sr = New System.IO.StreamReader(strArquivo)
             Try
-            StrLinha = sr.ReadLine()
-            StrMensagemErro = ""
-            intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-            tamanho = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-            intDescricao = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha))
-            While StrLinha <> Nothing
-                'Le o arquivo enquanto nao chegar ao final
-                strCodigo = StrLinha.Substring(intCodigo, tamanho)
-                strDescricao = StrLinha.Substring(intDescricao)
-                If Not Sistema.Gravar("Plano", strCodigo, strDescricao) Then
-                    StrMensagemErro = StrMensagemErro & Chr(13) & StrLinha
-                End If
                 StrLinha = sr.ReadLine()
-            End While
+                StrMensagemErro = ""
+                intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
+                tamanho = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
+                intDescricao = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha))
+                While StrLinha <> Nothing
+                    'Le o arquivo enquanto nao chegar ao final
+                    strCodigo = StrLinha.Substring(intCodigo, tamanho)
+                    strDescricao = StrLinha.Substring(intDescricao)
+                    If Not Sistema.Gravar("Plano", strCodigo, strDescricao) Then
+                        StrMensagemErro = StrMensagemErro & Chr(13) & StrLinha
+                    End If
+                    StrLinha = sr.ReadLine()
+                End While
             Finally
                 sr.Close()
             End Try
