@@ -92,7 +92,7 @@ Public Class frmCadEmpresa
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btImpLocal.Click
+    Private Sub btImpLocal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btImpLocal.Click
         Dim linha, cod, descr, mensagem, nomeArquivo As String
         Dim pos1, cod2, pos2 As Integer
         Dim ArquivoLeitura As StreamReader
@@ -144,7 +144,7 @@ Public Class frmCadEmpresa
     End Sub
 
     'importação dos registros da tabela tabDepartamento
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btImpDpto.Click
+    Private Sub btImpDpto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btImpDpto.Click
         Dim linha, cod, descr, mensagem, nomeArquivo As String
         Dim pos1, cod2, pos2 As Integer
 

@@ -43,7 +43,7 @@ Public Class frmMenu
 
     End Sub
 
-    Private Sub VelnenixPADataGridView_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles VelnenixPADataGridView.CellDoubleClick
+    Private Sub VelnenixPADataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles VelnenixPADataGridView.CellDoubleClick
         ' A fresh instance for each double-click, so its fields hold only the record loaded here.
         Dim c As New clsPA
         ' localiza o registro desejado (F se não achar, V se achou)

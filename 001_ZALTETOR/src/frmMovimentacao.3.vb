@@ -143,7 +143,7 @@ Partial Public Class frmMovimentacao
         End If
     End Sub
 
-    Private Sub VelnenixPADataGridView_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles VelnenixPADataGridView.CellDoubleClick
+    Private Sub VelnenixPADataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles VelnenixPADataGridView.CellDoubleClick
         ' A separate clsPA is used for the lookup, so PA is not touched until the next save.
         Dim Busca As New clsPA
         ' This relies on column positions: index 2 is read as the matrícula and index 1 as the
