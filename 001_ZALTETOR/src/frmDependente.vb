@@ -5,7 +5,6 @@ Public Class frmDependente
     ''' One instance per form window, reused on every save click.
     ''' </summary>
     Dim PADep As New clsPA
-    Dim validar As New clsValidar
 
     ''' <summary>
     ''' The lists show the lookup tables that frmMovimentacao holds filled, and start with nothing
@@ -26,7 +25,7 @@ Public Class frmDependente
     End Sub
 
     Private Sub btGra_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btGra.Click
-        validar = New clsValidar
+        Dim validar As New clsValidar
 
         PADep.versao = "11"
         PADep.tipoServico = ""
