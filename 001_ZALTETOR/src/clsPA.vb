@@ -1418,7 +1418,9 @@ Public Class clsPA
     ''' </summary>
     Public Function Total(ByVal txtStatus As String) As Integer
         Dim sql As String = "Select Count(*) from velnenixPA WHERE status = '" & Aspas(txtStatus) & "'"
-        objds.Clear()
+        ' The tables go too, so the count is column 0 even after CarregaDados has filled the
+        ' record's columns.
+        objds.Tables.Clear()
         Dim objcon As New OleDbConnection(conexao)
         Dim objda As New OleDbDataAdapter(sql, objcon)
         Dim qtd As Integer

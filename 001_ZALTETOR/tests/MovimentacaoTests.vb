@@ -90,7 +90,7 @@ Public Class MovimentacaoTests
         Dim gravado As New clsPA
         Assert.True(gravado.CarregaDados("4711", "MARIA DE SOUZA"))
         Assert.Equal({codigo, "RUA NOVA"}, {gravado.codigo, gravado.logradouroResidencial})
-        Assert.Equal(1, New clsPA().Total("Alterado"))
+        Assert.Equal(1, gravado.Total("Alterado"))
         Assert.Equal(1, mov.VelnenixPADataGridView.Rows.Count)
 
         Clicar(mov.btnSai, "No")
