@@ -49,10 +49,10 @@ Public Class frmCadEmpresa
                 mensagem = ""
 
                 ' The first line is the example shown in the prompt and is also imported. A cancelled
-                ' or non-numeric answer makes Integer.Parse throw before any line is read.
-                pos1 = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & linha))
-                cod2 = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & linha))
-                pos2 = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & linha))
+                ' or non-numeric answer ends the import before any line is read.
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & linha), pos1) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & linha), cod2) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & linha), pos2) Then Exit Sub
 
                 ' In Visual Basic an empty string equals Nothing, so the first blank line ends the
                 ' import just as end of file does.
@@ -111,9 +111,9 @@ Public Class frmCadEmpresa
                 linha = ArquivoLeitura.ReadLine
                 mensagem = ""
 
-                pos1 = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & linha))
-                cod2 = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & linha))
-                pos2 = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & linha))
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & linha), pos1) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & linha), cod2) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & linha), pos2) Then Exit Sub
 
                 Do While linha <> Nothing
 
@@ -164,9 +164,9 @@ Public Class frmCadEmpresa
                 linha = ArquivoLeitura.ReadLine
                 mensagem = ""
 
-                pos1 = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & linha))
-                cod2 = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & linha))
-                pos2 = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & linha))
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & linha), pos1) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & linha), cod2) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & linha), pos2) Then Exit Sub
 
                 Do While linha <> Nothing
 
@@ -252,9 +252,9 @@ Public Class frmCadEmpresa
                 linha = ArquivoLeitura.ReadLine
                 mensagem = ""
 
-                pos1 = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & linha))
-                cod2 = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & linha))
-                pos2 = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & linha))
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & linha), pos1) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & linha), cod2) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & linha), pos2) Then Exit Sub
 
                 Do While linha <> Nothing
 

@@ -40,10 +40,10 @@ Public Class frmCadParam
                 StrMensagemErro = ""
                 ' Positions are zero-based, as Substring expects. Example: with the line "01 Casado",
                 ' code start 0, length 2 and description start 3 give "01" and "Casado". A blank,
-                ' cancelled or non-numeric answer makes Integer.Parse throw before any row is written.
-                intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-                tamanho = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-                intDescricao = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha))
+                ' cancelled or non-numeric answer ends the import before any row is written.
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha), intCodigo) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha), tamanho) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha), intDescricao) Then Exit Sub
                 ' In VB, comparing a String with Nothing treats Nothing as "". So an empty line ends
                 ' the loop just like end of file, and any lines after it are never read. Every line
                 ' must be at least intCodigo + tamanho characters long, or Substring throws and the
@@ -94,9 +94,9 @@ Public Class frmCadParam
             Try
                 StrLinha = sr.ReadLine()
                 StrMensagemErro = ""
-                intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-                tamanho = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-                intDescricao = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha))
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha), intCodigo) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha), tamanho) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha), intDescricao) Then Exit Sub
                 While StrLinha <> Nothing
                     'Le o arquivo enquanto nao chegar ao final
                     strCodigo = StrLinha.Substring(intCodigo, tamanho)
@@ -137,9 +137,9 @@ Public Class frmCadParam
             Try
                 StrLinha = sr.ReadLine()
                 StrMensagemErro = ""
-                intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-                tamanho = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-                intDescricao = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha))
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha), intCodigo) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha), tamanho) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha), intDescricao) Then Exit Sub
                 While StrLinha <> Nothing
                     'Le o arquivo enquanto nao chegar ao final
                     strCodigo = StrLinha.Substring(intCodigo, tamanho)
@@ -180,10 +180,10 @@ Public Class frmCadParam
             Try
                 StrLinha = sr.ReadLine()
                 StrMensagemErro = ""
-                intUF = Integer.Parse(InputBox("Informe a posição inicial para a UF." & Chr(13) & "Exemplo: " & StrLinha))
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para a UF." & Chr(13) & "Exemplo: " & StrLinha), intUF) Then Exit Sub
                 ' A UF code is always taken as exactly two characters from the given start.
                 tamanho = 2
-                intEstado = Integer.Parse(InputBox("Informe a posição inicial para o nome do ESTADO." & Chr(13) & "Exemplo: " & StrLinha))
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para o nome do ESTADO." & Chr(13) & "Exemplo: " & StrLinha), intEstado) Then Exit Sub
                 While StrLinha <> Nothing
                     'Le o arquivo enquanto nao chegar ao final
                     strUF = StrLinha.Substring(intUF, tamanho)
@@ -225,9 +225,9 @@ Public Class frmCadParam
             Try
                 StrLinha = sr.ReadLine()
                 StrMensagemErro = ""
-                intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-                tamanho = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-                intDescricao = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha))
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha), intCodigo) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha), tamanho) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha), intDescricao) Then Exit Sub
                 While StrLinha <> Nothing
                     'Le o arquivo enquanto nao chegar ao final
                     strCodigo = StrLinha.Substring(intCodigo, tamanho)
@@ -268,9 +268,9 @@ Public Class frmCadParam
             Try
                 StrLinha = sr.ReadLine()
                 StrMensagemErro = ""
-                intCodigo = Integer.Parse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-                tamanho = Integer.Parse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha))
-                intDescricao = Integer.Parse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha))
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para o CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha), intCodigo) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a quantidade de caracter do CÓDIGO." & Chr(13) & "Exemplo: " & StrLinha), tamanho) Then Exit Sub
+                If Not Integer.TryParse(InputBox("Informe a posição inicial para a DESCRIÇÃO." & Chr(13) & "Exemplo: " & StrLinha), intDescricao) Then Exit Sub
                 While StrLinha <> Nothing
                     'Le o arquivo enquanto nao chegar ao final
                     strCodigo = StrLinha.Substring(intCodigo, tamanho)

@@ -39,6 +39,9 @@ Public Class CadastroTests
         ' A cancelled dialog imports nothing, not the file chosen before.
         Assert.Empty(Clicar(cadastro.btImpParent))
         Assert.Empty(cadastro.JalleRo.tabGrauParentesco.Rows)
+        ' A cancelled prompt ends the import.
+        Assert.Empty(Clicar(cadastro.btImpParent, Arquivo("01 FILHO")))
+        Assert.Empty(cadastro.JalleRo.tabGrauParentesco.Rows)
     End Sub
 
     <Fact>
@@ -75,6 +78,7 @@ Public Class CadastroTests
         Assert.Equal({"ACME LTDA", "BETA SA"}, Coluna(cadastro.TabEmpresaDataGridView, 1))
 
         Assert.Empty(Clicar(cadastro.btImpEmp))
+        Assert.Empty(Clicar(cadastro.btImpEmp, Arquivo("003GAMA SA"), "0"))
         Assert.Equal({"1 ACME LTDA", "2 BETA SA"}, Linhas(cadastro.JalleRo.tabEmpresa))
     End Sub
 

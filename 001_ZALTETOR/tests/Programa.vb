@@ -28,6 +28,7 @@ Friend Module Programa
     Function Responder(ByVal acao As Action, ByVal ParamArray respostas As String()) As List(Of String)
         Dim antes As Integer = dialogos.Mensagens.Count
         dialogos.Fila = New Queue(Of String)(respostas)
+        dialogos.Respondidas.Clear()
         acao()
         Assert.Empty(dialogos.Fila)
         Return dialogos.Mensagens.Skip(antes).ToList()
@@ -91,18 +92,19 @@ Friend NotInheritable Class Respostas
     Public ReadOnly Mensagens As New List(Of String)
     Public Fila As New Queue(Of String)
     Private WithEvents relogio As New Timer() With {.Interval = 50}
-    Private ReadOnly respondidas As New HashSet(Of Form)
+    Public ReadOnly Respondidas As New HashSet(Of Form)
 
     Sub New()
         relogio.Start()
     End Sub
 
     Private Sub Responder() Handles relogio.Tick
-        ' A file dialog shows the same window each time: once hidden, it is answered anew.
-        respondidas.RemoveWhere(Function(f) Not f.Visible)
-        Dim janela As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not respondidas.Contains(f))
+        ' A file dialog shows the same window each time: once hidden, or in the next Responder, it is
+        ' answered anew.
+        Respondidas.RemoveWhere(Function(f) Not f.Visible)
+        Dim janela As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not Respondidas.Contains(f))
         If janela Is Nothing Then Return
-        respondidas.Add(janela)
+        Respondidas.Add(janela)
         Dim botoes As List(Of Button) = janela.Controls.OfType(Of Button)().ToList()
         Dim texto As FieldInfo = janela.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         If texto IsNot Nothing Then
