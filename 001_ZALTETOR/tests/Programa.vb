@@ -99,9 +99,8 @@ Friend NotInheritable Class Respostas
     End Sub
 
     Private Sub Responder() Handles relogio.Tick
-        ' A file dialog shows the same window each time: once hidden, or in the next Responder, it is
-        ' answered anew.
-        Respondidas.RemoveWhere(Function(f) Not f.Visible)
+        ' A file dialog shows the same window each time; Responder clears Respondidas, so it is
+        ' answered anew in each.
         Dim janela As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not Respondidas.Contains(f))
         If janela Is Nothing Then Return
         Respondidas.Add(janela)
